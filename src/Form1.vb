@@ -33,10 +33,10 @@ Public Class Form1
         gr = PictureBox1.CreateGraphics()
         pen1.Width = 2
         For i = 0 To 8
-            gr.DrawLine(Pens.Blue, i * h1, 0, i * h1, w)
+            gr.DrawLine(Pens.Blue, i * h1, 0, i * h1, s)
         Next
         For j = 0 To 8
-            gr.DrawLine(Pens.Blue, 0, j * h2, s, j * h2)
+            gr.DrawLine(Pens.Blue, 0, j * h2, w, j * h2)
         Next
         For i = 0 To 7
             For j = 0 To 7
@@ -77,13 +77,13 @@ Public Class Form1
         gr.DrawImage(PicF, 5 * h1 + 1, s - h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(PicG, 6 * h1 + 1, s - h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(PicH, 7 * h1 + 1, s - h2 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic1, 8 * h1 + 1, 7 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic2, 8 * h1 + 1, 6 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic3, 8 * h1 + 1, 5 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic4, 8 * h1 + 1, 4 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic5, 8 * h1 + 1, 3 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic6, 8 * h1 + 1, 2 * h1 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(Pic7, 8 * h1 + 1, 1 * h1 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic1, 8 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic2, 8 * h1 + 1, 6 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic3, 8 * h1 + 1, 5 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic4, 8 * h1 + 1, 4 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic5, 8 * h1 + 1, 3 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic6, 8 * h1 + 1, 2 * h2 + 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic7, 8 * h1 + 1, 1 * h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(pic8, 8 * h1 + 1, 1, h1 - 2, h2 - 2)
         ' Fills the corner cell where the label row and the label column meet.
         gr.DrawImage(Pic_white, 8 * h1 + 1, 8 * h2 + 1, h1 - 2, h2 - 2)
@@ -119,7 +119,7 @@ Public Class Form1
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         gr.DrawImage(PicЛ_Ч_П_Б, 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicЛ_Ч_П_Ч, 7 * h1 + 1, 1, h1 - 2, h2 - 1)
-        gr.DrawImage(PicЛ_Б_П_Ч, 1, 7 * h1 + 1, h1 - 2, h2 - 1)
+        gr.DrawImage(PicЛ_Б_П_Ч, 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicЛ_Б_П_Б, 7 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -131,8 +131,8 @@ Public Class Form1
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
         gr.DrawImage(PicС_Ч_П_Б, 2 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicС_Ч_П_Ч, 5 * h1 + 1, 1, h1 - 2, h2 - 1)
-        gr.DrawImage(PicС_Б_П_Ч, 2 * h1 + 1, 7 * h1 + 1, h1 - 2, h2 - 1)
-        gr.DrawImage(PicС_Б_П_Б, 5 * h1 + 1, 7 * h1 + 1, h1 - 2, h2 - 1)
+        gr.DrawImage(PicС_Б_П_Ч, 2 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
+        gr.DrawImage(PicС_Б_П_Б, 5 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         ' Erases the pawn by redrawing the light square over the whole cell. Column 4, row 6 gives
