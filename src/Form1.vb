@@ -20,8 +20,8 @@ Public Class Form1
     Dim d1 As DateTime = DateTime.Now
     ''' <summary>
     ''' Sets the cell size and the Graphics that every other button draws with, so it has to run
-    ''' first; until then gr is Nothing. Drawing through CreateGraphics is not kept when the picture
-    ''' box repaints.
+    ''' first; until then gr is Nothing and the other buttons draw nothing. Drawing through
+    ''' CreateGraphics is not kept when the picture box repaints.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         w = PictureBox1.Width
@@ -30,6 +30,7 @@ Public Class Form1
         ' labels.
         h1 = w / 9
         h2 = s / 9
+        If gr IsNot Nothing Then gr.Dispose()
         gr = PictureBox1.CreateGraphics()
         pen1.Width = 2
         For i = 0 To 8
@@ -68,6 +69,7 @@ Public Class Form1
         Pic5 = My.Resources.x5 : Pic6 = My.Resources.x6 : Pic7 = My.Resources.x7
     End Sub
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        If gr Is Nothing Then Exit Sub
         ' Each image is inset by 1 pixel and shrunk by 2, so the grid lines stay visible.
         gr.DrawImage(PicA, 1, s - h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(PicB, h1 + 1, s - h2 + 1, h1 - 2, h2 - 2)
@@ -89,6 +91,7 @@ Public Class Form1
         gr.DrawImage(Pic_white, 8 * h1 + 1, 8 * h2 + 1, h1 - 2, h2 - 2)
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        If gr Is Nothing Then Exit Sub
         Dim c1 As Boolean
         For i = 0 To 7
             ' In row 1, an even column lies on a dark square, so the image follows the square
@@ -111,30 +114,35 @@ Public Class Form1
         Next
     End Sub
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        If gr Is Nothing Then Exit Sub
         gr.DrawImage(PicКр_Ч, 4 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicКр_Б, 4 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicФ_Б, 3 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicФ_Ч, 3 * h1 + 1, 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        If gr Is Nothing Then Exit Sub
         gr.DrawImage(PicЛ_Ч_П_Б, 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicЛ_Ч_П_Ч, 7 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicЛ_Б_П_Ч, 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicЛ_Б_П_Б, 7 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        If gr Is Nothing Then Exit Sub
         gr.DrawImage(PicК_Ч_П_Б, 6 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicК_Б_П_Ч, 6 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicК_Б_П_Б, h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicК_Ч_П_Ч, h1 + 1, 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        If gr Is Nothing Then Exit Sub
         gr.DrawImage(PicС_Ч_П_Б, 2 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicС_Ч_П_Ч, 5 * h1 + 1, 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicС_Б_П_Ч, 2 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
         gr.DrawImage(PicС_Б_П_Б, 5 * h1 + 1, 7 * h2 + 1, h1 - 2, h2 - 1)
     End Sub
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+        If gr Is Nothing Then Exit Sub
         ' Erases the pawn by redrawing the light square over the whole cell. Column 4, row 6 gives
         ' 4 + 6 = 10, which is even, so that square is light.
         gr.DrawImage(Pic_white, 4 * h1, 6 * h2, h1, h2)

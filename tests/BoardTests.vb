@@ -47,6 +47,9 @@ Public Class BoardTests
 
     <Fact>
     Public Sub Button1DrawsTheBoardAndTheGrid()
+        ' Before it, the other buttons draw nothing and the program goes on.
+        Dim before = Press("Button2", "Button3", "Button4", "Button5", "Button6", "Button7", "Button8")
+        Assert.NotEqual(White, Cell(before, 4, 4))
         Dim shot = Press("Button1")
         Assert.Equal(Light, Cell(shot, 0, 0))
         Assert.Equal(Light, Cell(shot, 7, 7))
