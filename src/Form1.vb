@@ -92,12 +92,10 @@ Public Class Form1
     End Sub
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         If gr Is Nothing Then Exit Sub
-        Dim c1 As Boolean
         For i = 0 To 7
             ' In row 1, an even column lies on a dark square, so the image follows the square
             ' colour underneath.
-            c1 = i Mod 2 = 0
-            If c1 Then
+            If i Mod 2 = 0 Then
                 gr.DrawImage(PicП_Ч_П_Ч, i * h1 + 1, h2 + 1, h1 - 2, h2 - 1)
             Else
                 gr.DrawImage(PicП_Ч_П_Б, i * h1 + 1, h2 + 1, h1 - 2, h2 - 1)
@@ -105,8 +103,7 @@ Public Class Form1
         Next
         For i = 0 To 7
             ' In row 6 the parity flips: here odd columns are the dark squares.
-            c1 = i Mod 2 = 1
-            If c1 Then
+            If i Mod 2 = 1 Then
                 gr.DrawImage(PicП_Б_П_Ч, i * h1 + 1, 6 * h2 + 1, h1 - 2, h2 - 1)
             Else
                 gr.DrawImage(PicП_Б_П_Б, i * h1 + 1, 6 * h2 + 1, h1 - 2, h2 - 1)
