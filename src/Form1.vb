@@ -5,7 +5,7 @@ Public Class Form1
     Dim PicК_Ч_П_Б, PicК_Ч_П_Ч, PicК_Б_П_Б, PicК_Б_П_Ч, PicС_Ч_П_Ч
     Dim PicС_Ч_П_Б, PicС_Б_П_Ч, PicС_Б_П_Б, PicКр_Ч, PicКр_Б, PicФ_Б
     Dim PicФ_Ч, PicA, PicB, PicC, PicE, Pic_white, PicD, PicF, PicG, PicH
-    Dim Pic1, Pic2, Pic3, Pic4, Pic5, Pic6, Pic7, pic8
+    Dim Pic1, Pic2, Pic3, Pic4, Pic5, Pic6, Pic7, Pic8
     Dim pen1 As New Pen(Color.Brown)
     Dim penf As New Pen(Color.Black)
 
@@ -63,7 +63,7 @@ Public Class Form1
         PicС_Б_П_Б = My.Resources.слон_б_п_б
         PicКр_Б = My.Resources.король_б : PicКр_Ч = My.Resources.король_ч
         PicФ_Б = My.Resources.ферзь_б : PicФ_Ч = My.Resources.ферзь_ч
-        pic8 = My.Resources.x8 : PicA = My.Resources.a : PicB = My.Resources.b : PicC = My.Resources.c : PicD = My.Resources.d
+        Pic8 = My.Resources.x8 : PicA = My.Resources.a : PicB = My.Resources.b : PicC = My.Resources.c : PicD = My.Resources.d
         PicE = My.Resources.e : PicF = My.Resources.f : PicG = My.Resources.g : PicH = My.Resources.h
         Pic1 = My.Resources.x1 : Pic2 = My.Resources.x2 : Pic3 = My.Resources.x3 : Pic4 = My.Resources.x4
         Pic5 = My.Resources.x5 : Pic6 = My.Resources.x6 : Pic7 = My.Resources.x7
@@ -86,7 +86,7 @@ Public Class Form1
         gr.DrawImage(Pic5, 8 * h1 + 1, 3 * h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(Pic6, 8 * h1 + 1, 2 * h2 + 1, h1 - 2, h2 - 2)
         gr.DrawImage(Pic7, 8 * h1 + 1, 1 * h2 + 1, h1 - 2, h2 - 2)
-        gr.DrawImage(pic8, 8 * h1 + 1, 1, h1 - 2, h2 - 2)
+        gr.DrawImage(Pic8, 8 * h1 + 1, 1, h1 - 2, h2 - 2)
         ' Fills the corner cell where the label row and the label column meet.
         gr.DrawImage(Pic_white, 8 * h1 + 1, 8 * h2 + 1, h1 - 2, h2 - 2)
     End Sub
